@@ -14,19 +14,19 @@ Public Class SettingsTests
     <Fact>
     Public Sub SavedSettingsComeBackOnTheNextStart()
         Dim settings = My.MySettings.Default
-        Dim stamp = DateTime.Now.Ticks Mod 100000
+        Dim stamp = CInt(DateTime.Now.Ticks Mod 100000)
         Dim checkedBefore = New My.MySettings().Checked
         settings.Year = stamp.ToString()
         settings.Checked = Not checkedBefore
-        settings.CollageCP1 = New Point(CInt(stamp), -CInt(stamp))
-        settings.CollageCSP1 = New Size(CInt(stamp) + 1, CInt(stamp) + 2)
+        settings.CollageCP1 = New Point(stamp, -stamp)
+        settings.CollageCSP1 = New Size(stamp + 1, stamp + 2)
         settings.Save()
 
         Dim nextStart As New My.MySettings()
         Assert.Equal(stamp.ToString(), nextStart.Year)
         Assert.Equal(Not checkedBefore, nextStart.Checked)
-        Assert.Equal(New Point(CInt(stamp), -CInt(stamp)), nextStart.CollageCP1)
-        Assert.Equal(New Size(CInt(stamp) + 1, CInt(stamp) + 2), nextStart.CollageCSP1)
+        Assert.Equal(New Point(stamp, -stamp), nextStart.CollageCP1)
+        Assert.Equal(New Size(stamp + 1, stamp + 2), nextStart.CollageCSP1)
     End Sub
 
 End Class
